@@ -44,7 +44,9 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
-        Me.rtxtSumWords.Paste()
+        ' Plain text: Mono writes the rich text of a copied Greek or Hebrew word as escapes that
+        ' paste back as other characters.
+        Me.rtxtSumWords.Paste(DataFormats.GetFormat(DataFormats.UnicodeText))
     End Sub
 
     ''' <summary>
@@ -98,6 +100,15 @@ Partial Public Class frmMain
             Me.rtxtSumWords.SelectAll()
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' File > Close closes the active verses window; with none open it does nothing.
+    ''' </summary>
+    Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
+        If Not Me.ActiveMdiChild Is Nothing Then
+            Me.ActiveMdiChild.Close()
+        End If
     End Sub
 
     Private Sub MenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem6.Click
