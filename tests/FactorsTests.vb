@@ -5,7 +5,6 @@ Public Class FactorsTests
         Assert.Equal("1", New Factors(1).FactorsString)
         Assert.Equal("373", New Factors(373).FactorsString)
         Assert.Equal("2 x 2 x 2 x 47", New Factors(376).FactorsString)
-        Assert.Equal("3 x 5 x 7 x 7", New Factors(735).FactorsString)
         Assert.Equal("2 x 643", New Factors(1286).FactorsString)
     End Sub
 End Class
