@@ -108,15 +108,15 @@ Module GlobalCode
                 ' These five code points add nothing, and Stop pauses here when a debugger is
                 ' attached.
                 Case 1520 'Qamets that's not part of a word
-                    Stop
+                    If Debugger.IsAttached Then Stop
                 Case 1521 'Vet with rafe (for BHS)
-                    Stop
+                    If Debugger.IsAttached Then Stop
                 Case 1522 'Only occurs in Isaiah 25:5 and Ezekiel 14:9
-                    Stop
+                    If Debugger.IsAttached Then Stop
                 Case 1523 'Sholom on Vav
-                    Stop
+                    If Debugger.IsAttached Then Stop
                 Case 1524 'Pattah on tav
-                    Stop
+                    If Debugger.IsAttached Then Stop
                 ' Any other character, including spaces and every Greek letter in mixed text, is
                 ' written to the console and adds nothing.
                 Case Else

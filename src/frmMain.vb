@@ -115,5 +115,6 @@ Partial Public Class frmMain
         Dim frm As New frmAbout
 
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 End Class
