@@ -15,7 +15,7 @@ Partial Public Class frmMain
     ''' Opens a new frmBible as an MDI child. Focus is set only after Show, once the child and its
     ''' text box exist on screen.
     ''' </summary>
-    Private Sub mnuFileNem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFileNew.Click
+    Private Sub mnuFileNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFileNew.Click
         Dim frm As New frmBible
 
         Me.Cursor = Cursors.WaitCursor
